@@ -1,11 +1,3 @@
-Class GenerateMySQL5Hash
-    Inherits Exception
-
-End Class
-Class TextBox1
-    Inherits System.Exception
-
-End Class
 Namespace My.Resources
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
